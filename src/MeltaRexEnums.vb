@@ -1,0 +1,12 @@
+''' <summary>
+''' Member names match three IClassService operations, and the values run from 0 to 2.
+''' </summary>
+Public Enum AY_SerivceName
+    GetRecProfileRecords
+    GetRecSubmittedRecords
+    GetAppSubmittedRecords
+End Enum
+Public Enum AY_SQLType
+    SQL_Select
+    SQLWhere
+End Enum

@@ -1,0 +1,14 @@
+Namespace ProdAYWSIClassStream
+    
+    <System.ServiceModel.ServiceContractAttribute(ConfigurationName:="ProdAYWSIClassStream.IIClassStreamService"),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
+    Public Interface IIClassStreamService
+        
+        ''' <summary>
+        ''' The caller must close the returned Stream. The request arguments are ordinary
+        ''' parameters, and only the reply body is streamed.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IIClassStreamService/GetApplicationPdfByteStream", ReplyAction:="http://tempuri.org/IIClassStreamService/GetApplicationPdfByteStreamResponse")>  _
+        Function GetApplicationPdfByteStream(ByVal userID As String, ByVal password As String, ByVal packageID As Integer, ByVal applicantID As Integer, ByVal documentTemplate As String, ByVal printXML As String) As System.IO.Stream
+    End Interface
+End Namespace
