@@ -134,7 +134,7 @@ Public Class Form2
     Private Function GetSQLFieldName(ByRef strFieldName As String, ByVal AY_SerivceName As AY_SerivceName, Optional ByRef strValue As String = "") As String
         Dim strTmpoperator As String
         Select Case AY_SerivceName
-            Case AY_SerivceName.GetRecProfiles
+            Case AY_SerivceName.GetRecProfileRecords
                 strTmpoperator = strFieldName.ToLower
 
                 ' Only these three ids have columns. Date and first-name values get single quotes,
