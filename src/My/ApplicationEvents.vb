@@ -1,0 +1,20 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' "FormPrint" or "Form2" as the first argument opens that form; with none, FormForTesters.
+        ''' </summary>
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            If e.CommandLine.Count = 0 Then Exit Sub
+            Select Case e.CommandLine(0)
+                Case "FormPrint"
+                    Me.MainForm = Global.SelriVo.FormPrint
+                Case "Form2"
+                    Me.MainForm = Global.SelriVo.Form2
+            End Select
+        End Sub
+
+    End Class
+
+End Namespace
