@@ -1,14 +1,15 @@
 ' Stand-in for the remote iClass service: every reply is computed from the call's input and the
 ' data file iclass-data.xml. All the IIClassService contracts share one wire, so this answers the
 ' QA, Production and Dev clients alike. Mono passes a fault's text on only with exception detail
-' included, hence IncludeExceptionDetailInFaults.
+' included. Calls run on the service's own threads, never queued to a form's thread that waits
+' for their reply.
 Imports System.Globalization
 Imports System.IO
 Imports System.ServiceModel
 Imports System.Text
 Imports System.Text.RegularExpressions
 
-<ServiceBehavior(IncludeExceptionDetailInFaults:=True)>
+<ServiceBehavior(IncludeExceptionDetailInFaults:=True, UseSynchronizationContext:=False)>
 Public Class IClassStandIn
     Implements SelriVo.AYWSIClass.IIClassService, SelriVo.AYWSIClassStream.IIClassStreamService
 
