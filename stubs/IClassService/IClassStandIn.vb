@@ -76,8 +76,17 @@ Public Class IClassStandIn
             Next
         End If
         Dim asked = XElement.Parse(attributesXML).Elements("attr").ToList()
-        Dim list = found.Select(Function(r) New XElement("record", asked.Select(Function(a) New XElement("attr", New XAttribute("id", a.@id), If(a.@onlyNumbers = "1", Regex.Replace(FieldValue(r, a.@id), "[^0-9]", ""), FieldValue(r, a.@id)))))).ToList()
+        Dim list = found.Select(Function(r) New XElement("record", asked.Select(Function(a) Attr(r, a)))).ToList()
         Return New XElement("records", New XAttribute("count", list.Count), list).ToString(SaveOptions.DisableFormatting)
+    End Function
+
+    ''' <summary>
+    ''' One asked attribute of a record: its value, digits only where onlyNumbers='1'.
+    ''' </summary>
+    Private Shared Function Attr(ByVal record As XElement, ByVal asked As XElement) As XElement
+        Dim value = FieldValue(record, asked.@id)
+        If asked.@onlyNumbers = "1" Then value = Regex.Replace(value, "[^0-9]", "")
+        Return New XElement("attr", New XAttribute("id", asked.@id), value)
     End Function
 
     Public Function GetRecProfileRecords(ByVal userId As String, ByVal password As String, ByVal packageId As Integer, ByVal searchXML As String, ByVal attributesXML As String) As String Implements SelriVo.AYWSIClass.IIClassService.GetRecProfileRecords
