@@ -135,7 +135,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbserver.example\SQL01;Initial Catalog=ic001commonPrd;User ID=<db-user>;Password=<db-password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbserver.example\SQL01;Initial Catalog=ic001commonPrd")>  _
         Public ReadOnly Property CommonDBConnectionString() As String
             Get
                 Return CType(Me("CommonDBConnectionString"),String)
