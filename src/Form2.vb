@@ -18,8 +18,7 @@ Public Class Form2
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim strOutPut As String
 
-        ' Convert.ToInt32 throws on an empty or non-numeric package ID, or one outside Int32
-        ' range. Nothing here catches it, so the call is never made.
+        If Not ValidatePackageID() Then Exit Sub
         strOutPut = objWS.GetRecProfileRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
         txtOutput.Text = strOutPut
     End Sub
@@ -181,6 +180,7 @@ Public Class Form2
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim strOutPut As String
 
+        If Not ValidatePackageID() Then Exit Sub
         strOutPut = objWS.GetAppSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
         txtOutput.Text = strOutPut
     End Sub
@@ -201,9 +201,20 @@ Public Class Form2
         Return True
     End Function
 
+    ''' <summary>
+    ''' The package ID must convert to an Int32 for the calls; otherwise says so and moves focus there.
+    ''' </summary>
+    Private Function ValidatePackageID() As Boolean
+        If IsNumeric(txtPackageID.Text) Then Return True
+        MessageBox.Show("Please enter a whole number as the Package ID.")
+        txtPackageID.Focus()
+        Return False
+    End Function
+
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim strOutPut As String
 
+        If Not ValidatePackageID() Then Exit Sub
         strOutPut = objWS.GetRecSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
         txtOutput.Text = strOutPut
     End Sub

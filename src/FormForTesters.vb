@@ -246,12 +246,12 @@ Public Class FormForTesters
     End Sub
 
     ''' <summary>
-    ''' Stops at the first blank or whitespace-only field, in the order package ID, password, user
-    ''' ID, and moves focus there. It only tests for blank, so the package ID must still parse as an
-    ''' Int32 for Convert.ToInt32 in the caller.
+    ''' Stops at the first field that fails, in the order package ID, password, user ID, and moves
+    ''' focus there. The package ID must parse as an Int32 for Convert.ToInt32 in the caller; the
+    ''' password and user ID must not be blank or whitespace-only.
     ''' </summary>
     Private Function ValidateInput() As Boolean
-        If txtPackageID.Text.Trim() = "" Then
+        If Not Integer.TryParse(txtPackageID.Text, Nothing) Then
             MessageBox.Show("Please enter an Admission Package ID when getting Apps and Recommendation Package ID when getting Recs.")
             txtPackageID.Focus()
             Return False

@@ -41,4 +41,15 @@ Public Class Form2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NonNumericPackageIdIsNamedWithoutACall()
+        Using form = Show(Of Form2)()
+            Check(form, "RadioButton1")
+            Type(form, "txtPackageID", "23a")
+            Assert.Equal(1, ClickClosingBoxes(form, "Button2"))
+            Assert.Same(Find(Of Control)(form, "txtPackageID"), form.ActiveControl)
+            Assert.Equal("", Text(form, "txtOutput"))
+        End Using
+    End Sub
+
 End Class

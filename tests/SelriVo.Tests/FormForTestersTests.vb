@@ -97,24 +97,13 @@ Public Class FormForTestersTests
     End Sub
 
     <Fact>
-    Public Sub BlankFieldIsNamedAndFocusedWithoutACall()
-        For Each blank In {"txtPackageID", "txtPassword", "txtUserID"}
+    Public Sub BadFieldIsNamedAndFocusedWithoutACall()
+        For Each bad In {("txtPackageID", " "), ("txtPackageID", "472a"), ("txtPassword", " "), ("txtUserID", " ")}
             Using form = ShowOnStandIn(StandIn)
                 Check(form, "RadioButton1")
-                Type(form, blank, " ")
-                Dim shown As New List(Of String)
-                Using closer As New Timer With {.Interval = 200}
-                    AddHandler closer.Tick, Sub()
-                                                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
-                                                    shown.Add(box.GetType().Name)
-                                                    box.Close()
-                                                Next
-                                            End Sub
-                    closer.Start()
-                    Click(form, "Button2")
-                End Using
-                Assert.Single(shown)
-                Assert.Same(Find(Of Control)(form, blank), form.ActiveControl)
+                Type(form, bad.Item1, bad.Item2)
+                Assert.Equal(1, ClickClosingBoxes(form, "Button2"))
+                Assert.Same(Find(Of Control)(form, bad.Item1), form.ActiveControl)
                 Assert.Equal("", Text(form, "txtOutput"))
             End Using
         Next

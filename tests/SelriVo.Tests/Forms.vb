@@ -42,6 +42,24 @@ Module Forms
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Clicks a button and closes each message box the click shows; returns how many it showed.
+    ''' </summary>
+    Public Function ClickClosingBoxes(ByVal form As Form, ByVal name As String) As Integer
+        Dim shown = 0
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            shown += 1
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Click(form, name)
+        End Using
+        Return shown
+    End Function
+
     Public Function Text(ByVal form As Form, ByVal name As String) As String
         Return Find(Of Control)(form, name).Text
     End Function
