@@ -250,8 +250,8 @@ Partial Class FormPrint
         'uxCreateTiff
         '
         Me.uxCreateTiff.AutoSize = True
-        Me.uxCreateTiff.Checked = My.MySettings.Default.CreateTiffFile
         Me.uxCreateTiff.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.uxCreateTiff.Checked = My.MySettings.Default.CreateTiffFile
         Me.uxCreateTiff.Location = New System.Drawing.Point(446, 16)
         Me.uxCreateTiff.Name = "uxCreateTiff"
         Me.uxCreateTiff.Size = New System.Drawing.Size(96, 17)

@@ -87,6 +87,19 @@ Public Class FormPrintTests
     End Sub
 
     <Fact>
+    Public Sub CreateTiffBoxFollowsTheSetting()
+        Dim settings As Object = GetType(FormPrint).Assembly.GetType("SelriVo.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        settings("CreateTiffFile") = False
+        Try
+            Using form = Show(Of FormPrint)()
+                Assert.False(Find(Of CheckBox)(form, "uxCreateTiff").Checked)
+            End Using
+        Finally
+            settings("CreateTiffFile") = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LeavingTheEditedUrlSendsTheNextCallThere()
         Using form = ShowSignedIn()
             Dim url = Find(Of TextBox)(form, "uxWSUrl")
