@@ -388,10 +388,16 @@ Public Class FormForTesters
 
     ''' <summary>
     ''' Reads uxWSUrl on every call, so an address typed into the box replaces the configured
-    ''' endpoint address for the next request.
+    ''' endpoint address for the next request. A client keeps the address of its first call, so a
+    ''' new address after that takes a new client of the same kind.
     ''' </summary>
     Private Sub SetWebServiceURL()
-        objWS.Endpoint.Address = New System.ServiceModel.EndpointAddress(uxWSUrl.Text.Trim())
+        Dim address As New System.ServiceModel.EndpointAddress(uxWSUrl.Text.Trim())
+        If objWS.State <> System.ServiceModel.CommunicationState.Created AndAlso address.Uri <> objWS.Endpoint.Address.Uri Then
+            objWS.Abort()
+            objWS = Activator.CreateInstance(objWS.GetType(), objWS.Endpoint.Binding, address)
+        End If
+        objWS.Endpoint.Address = address
 
     End Sub
     

@@ -32,7 +32,17 @@ Public Class FormPrint
     End Sub
 
     Private Sub uxWSUrl_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxWSUrl.Validated
-        ' An invalid URI throws here, and the previous address stays in use.
-        objWS.Endpoint.Address = New System.ServiceModel.EndpointAddress(uxWSUrl.Text)
+        ' An invalid URI is reported in the output box, and the previous address stays in use. A
+        ' client keeps the address of its first call, so a new address after that takes a new client.
+        Try
+            Dim address As New System.ServiceModel.EndpointAddress(uxWSUrl.Text)
+            If objWS.State <> System.ServiceModel.CommunicationState.Created AndAlso address.Uri <> objWS.Endpoint.Address.Uri Then
+                objWS.Abort()
+                objWS = New ProdAYWSIClass.IClassServiceClient("IClassService1", address)
+            End If
+            objWS.Endpoint.Address = address
+        Catch ex As UriFormatException
+            uxOutput.Text = ex.Message
+        End Try
     End Sub
 End Class

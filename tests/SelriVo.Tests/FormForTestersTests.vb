@@ -110,6 +110,16 @@ Public Class FormForTestersTests
     End Sub
 
     <Fact>
+    Public Sub EditedUrlTakesTheCallsAfterTheFirst()
+        Using form = ShowOnStandIn(StandIn)
+            Check(form, "RadioButton1")
+            Click(form, "Button2")
+            Type(form, "uxWSUrl", "http://localhost:8732/iclassservice.svc")
+            Assert.Throws(Of ServiceModel.EndpointNotFoundException)(Sub() Click(form, "Button2"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CreateAppImageJobSendsTrimmedFields()
         Using form = ShowOnStandIn(StandIn)
             Type(form, "txtPackageID", "22")

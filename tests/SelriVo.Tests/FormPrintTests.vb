@@ -100,12 +100,20 @@ Public Class FormPrintTests
     End Sub
 
     <Fact>
-    Public Sub LeavingTheEditedUrlSendsTheNextCallThere()
+    Public Sub LeavingTheUrlBoxSendsTheNextCallToItsAddress()
         Using form = ShowSignedIn()
             Dim url = Find(Of TextBox)(form, "uxWSUrl")
-            url.Focus()
-            url.Text = "http://localhost:8732/iclassservice.svc"
-            Find(Of TextBox)(form, "uxJobID").Focus()
+            Dim leave = Sub(address As String)
+                            url.Focus()
+                            url.Text = address
+                            Find(Of TextBox)(form, "uxJobID").Focus()
+                        End Sub
+            Click(form, "uxCreateAppImages")
+            leave("")
+            Assert.StartsWith("Invalid URI", Text(form, "uxOutput"))
+            Click(form, "uxCreateAppImages")
+            Assert.Equal("App", Reply(form).@type)
+            leave("http://localhost:8732/iclassservice.svc")
             Assert.Throws(Of ServiceModel.EndpointNotFoundException)(Sub() Click(form, "uxCreateAppImages"))
         End Using
     End Sub
