@@ -409,6 +409,7 @@ Public Class FormForTesters
     ''' are endpoint configuration names and must exist in the application config.
     ''' </summary>
     Private Sub rbQAService_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbQAService.CheckedChanged
+        If objWS IsNot Nothing Then objWS.Abort()
         If RadioButton7.Checked = True Then
             objWS = New AYWSIClassStream.IClassStreamServiceClient("IClassService24")
             uxWSUrl.Text = "https://qa.webservices.example/IClassStreamService.svc/IClassStreamService"
@@ -423,6 +424,7 @@ Public Class FormForTesters
     ''' IClassService6 must exist in the config.
     ''' </summary>
     Private Sub rbProductionService_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbProductionService.CheckedChanged
+        If objWS IsNot Nothing Then objWS.Abort()
         If RadioButton7.Checked = True Then
             objWS = New ProdAYWSIClassStream.IClassStreamServiceClient("IClassService25")
             uxWSUrl.Text = "https://webservices.example/IClassStreamService.svc/IClassStreamService"
@@ -436,6 +438,7 @@ Public Class FormForTesters
     ''' Same pattern again, for dev, using configuration names IClassService26 and IClassService8.
     ''' </summary>
     Private Sub rbDevService_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbDevService.CheckedChanged
+        If objWS IsNot Nothing Then objWS.Abort()
         If RadioButton7.Checked = True Then
             objWS = New DevEVNOVELStream.IClassStreamServiceClient("IClassService26")
             uxWSUrl.Text = "https://localhost/IClassStreamService.svc/IClassStreamService"
@@ -566,6 +569,7 @@ Public Class FormForTesters
         ' The environment radios sit in Panel1, a separate group, so their state is read here. The
         ' environment handlers rebuild the client only when the environment changes, not when
         ' RadioButton7 does.
+        If objWS IsNot Nothing Then objWS.Abort()
         If rbDevService.Checked = True Then
             If RadioButton7.Checked = True Then
                 objWS = New DevEVNOVELStream.IClassStreamServiceClient("IClassService26")
@@ -594,11 +598,12 @@ Public Class FormForTesters
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Dim sResults As IO.Stream = Nothing
+        Dim ms As IO.FileStream = Nothing
         Try
             SetWebServiceURL()
 
             txtImageJobOutPutMessage.Text = String.Empty
-            Dim sResults As IO.Stream
             sResults = objWS.GetApplicationPdfByteStream(txtUserID.Text, _
                                                           txtPassword.Text, _
                                                           Convert.ToInt32(txtPackageID.Text), _
@@ -627,7 +632,7 @@ Public Class FormForTesters
             End If
             ' The old file was deleted just above, so Append mode starts a new empty file and the
             ' loop writes from its start.
-            Dim ms As New IO.FileStream(fileName, IO.FileMode.Append, IO.FileAccess.Write, IO.FileShare.ReadWrite)
+            ms = New IO.FileStream(fileName, IO.FileMode.Append, IO.FileAccess.Write, IO.FileShare.ReadWrite)
 
 
             ' Reads at most 4096 bytes at a time; the buffer, declared with upper bound 4096,
@@ -662,6 +667,9 @@ Public Class FormForTesters
                 txtImageJobOutPutMessage.Text = ex.Message
             End If
 
+        Finally
+            If ms IsNot Nothing Then ms.Close()
+            If sResults IsNot Nothing Then sResults.Close()
         End Try
     End Sub
 
