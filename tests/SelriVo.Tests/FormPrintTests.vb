@@ -13,19 +13,23 @@ Public Class FormPrintTests
         Return form
     End Function
 
+    ''' <summary>
+    ''' The program's My.Settings, a Friend class outside this assembly.
+    ''' </summary>
+    Private Shared ReadOnly Settings As Object = GetType(FormPrint).Assembly.GetType("SelriVo.My.MySettings").GetProperty("Default").GetValue(Nothing)
+
     Private Shared Function Reply(ByVal form As Form) As XElement
         Return XElement.Parse(Text(form, "uxOutput"))
     End Function
 
     <Fact>
     Public Sub OpensWithTheSettings()
-        Dim settings As Object = GetType(FormPrint).Assembly.GetType("SelriVo.My.MySettings").GetProperty("Default").GetValue(Nothing)
         Using form = Show(Of FormPrint)()
             For Each pair In {("uxWSUrl", "WSUrl"), ("uxUserName", "WSUserID"), ("uxPassword", "WSPassword"),
                               ("uxAppPackageID", "AppPackageID"), ("uxRecPackageID", "RecPackageID"), ("uxAppIDs", "ApplicantIDs"),
                               ("uxPDFFile", "InputPDFFileName"), ("uxFileNamingConvention", "OutputFileNamingConvention"),
                               ("uxUploadQuestionIDs", "UploadQuestionIDs")}
-                Assert.Equal(CStr(settings(pair.Item2)), Text(form, pair.Item1))
+                Assert.Equal(CStr(Settings(pair.Item2)), Text(form, pair.Item1))
             Next
             Assert.Equal("267212", Text(form, "uxUploadQuestionIDs"))
         End Using
@@ -88,14 +92,13 @@ Public Class FormPrintTests
 
     <Fact>
     Public Sub CreateTiffBoxFollowsTheSetting()
-        Dim settings As Object = GetType(FormPrint).Assembly.GetType("SelriVo.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        settings("CreateTiffFile") = False
+        Settings("CreateTiffFile") = False
         Try
             Using form = Show(Of FormPrint)()
                 Assert.False(Find(Of CheckBox)(form, "uxCreateTiff").Checked)
             End Using
         Finally
-            settings("CreateTiffFile") = True
+            Settings("CreateTiffFile") = True
         End Try
     End Sub
 
