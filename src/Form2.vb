@@ -22,7 +22,7 @@ Public Class Form2
         strOutPut = objWS.GetRecProfileRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
         txtOutput.Text = strOutPut
     End Sub
-    Private Function Build_Sql(ByVal strSearchDetailsXML As String, ByVal AY_SerivceName As AY_SerivceName, ByVal AY_SQLType As AY_SQLType) As String
+    Private Function Build_Sql(ByVal strSearchDetailsXML As String, ByVal AY_ServiceName As AY_ServiceName, ByVal AY_SQLType As AY_SQLType) As String
         Dim objXMLReader As XmlReader
         Dim strID As String = ""
         Dim strOperator As String = ""
@@ -53,7 +53,7 @@ Public Class Form2
 
                             If AY_SQLType = SelriVo.AY_SQLType.SQL_Select Then
                                 If strID <> "" Then
-                                    strSQLFieldName = GetSQLFieldName(strID, AY_SerivceName)
+                                    strSQLFieldName = GetSQLFieldName(strID, AY_ServiceName)
                                     strID = ""
                                 End If
                             ElseIf AY_SQLType = SelriVo.AY_SQLType.SQLWhere Then
@@ -67,7 +67,7 @@ Public Class Form2
                                     ' trailing strValue is read already quoted. For example,
                                     ' id='recFirstName' value='Ann' operator='equals' gives
                                     ' "firstname = 'Ann'".
-                                    strSQLWhere = GetSQLFieldName(strID, AY_SerivceName, strValue) & " " & GetSQLOperator(strOperator) & " " & strValue
+                                    strSQLWhere = GetSQLFieldName(strID, AY_ServiceName, strValue) & " " & GetSQLOperator(strOperator) & " " & strValue
 
                                     strID = ""
                                     strValue = ""
@@ -130,10 +130,10 @@ Public Class Form2
             Return ""
         End If
     End Function
-    Private Function GetSQLFieldName(ByRef strFieldName As String, ByVal AY_SerivceName As AY_SerivceName, Optional ByRef strValue As String = "") As String
+    Private Function GetSQLFieldName(ByRef strFieldName As String, ByVal AY_ServiceName As AY_ServiceName, Optional ByRef strValue As String = "") As String
         Dim strTmpoperator As String
-        Select Case AY_SerivceName
-            Case AY_SerivceName.GetRecProfileRecords
+        Select Case AY_ServiceName
+            Case AY_ServiceName.GetRecProfileRecords
                 strTmpoperator = strFieldName.ToLower
 
                 ' Only these three ids have columns. Date and first-name values get single quotes,
@@ -149,9 +149,9 @@ Public Class Form2
                 Else
                     Return ""
                 End If
-            Case AY_SerivceName.GetRecSubmittedRecords
+            Case AY_ServiceName.GetRecSubmittedRecords
 
-            Case AY_SerivceName.GetAppSubmittedRecords
+            Case AY_ServiceName.GetAppSubmittedRecords
 
         End Select
         ' GetRecSubmittedRecords and GetAppSubmittedRecords have no mappings and fall through to

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Member names match three IClassService operations, and the values run from 0 to 2.
 ''' </summary>
-Public Enum AY_SerivceName
+Public Enum AY_ServiceName
     GetRecProfileRecords
     GetRecSubmittedRecords
     GetAppSubmittedRecords

@@ -57,7 +57,7 @@ Namespace ProdAYWSIClass
         End Function
         
         ''' <summary>
-        ''' The three Get...Records calls share one argument list, matching the three AY_SerivceName
+        ''' The three Get...Records calls share one argument list, matching the three AY_ServiceName
         ''' values.
         ''' </summary>
         Public Function GetAppSubmittedRecords(ByVal userID As String, ByVal password As String, ByVal packageID As Integer, ByVal searchXML As String, ByVal attributesXML As String) As String Implements SelriVo.ProdAYWSIClass.IIClassService.GetAppSubmittedRecords
