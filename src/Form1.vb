@@ -4,9 +4,9 @@ Imports System.Xml
 Public Class Form1
     ''' <summary>
     ''' Runs for the Invoke button and also when Enter is pressed, because the form's AcceptButton
-    ''' is btnInvoke; the Handles clause, not the method name, wires this up.
+    ''' is btnInvoke.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInvoke.Click
+    Private Sub btnInvoke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInvoke.Click
         Dim strUserName, strPassword As String
         strUserName = "testuser"
         strPassword = "<password>"

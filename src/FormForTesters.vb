@@ -133,7 +133,7 @@ Public Class FormForTesters
 
 
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormForTesters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Checking QA raises rbQAService_CheckedChanged, which creates objWS and fills uxWSUrl. It
         ' has to run before the endpoint is set below, or objWS is still Nothing there.
         rbQAService.Checked = True
@@ -241,7 +241,7 @@ Public Class FormForTesters
         txtOutput.Text = FormatXML(sResults)
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPackageID.TextChanged
+    Private Sub txtPackageID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPackageID.TextChanged
 
     End Sub
 
