@@ -131,20 +131,20 @@ Public Class Form2
         End If
     End Function
     Private Function GetSQLFieldName(ByRef strFieldName As String, ByVal AY_ServiceName As AY_ServiceName, Optional ByRef strValue As String = "") As String
-        Dim strTmpoperator As String
+        Dim strTmpFieldName As String
         Select Case AY_ServiceName
             Case AY_ServiceName.GetRecProfileRecords
-                strTmpoperator = strFieldName.ToLower
+                strTmpFieldName = strFieldName.ToLower
 
                 ' Only these three ids have columns. Date and first-name values get single quotes,
                 ' while packageId stays unquoted. Any other id returns "".
-                If strTmpoperator = ("recCreatedDate").ToLower Then
+                If strTmpFieldName = ("recCreatedDate").ToLower Then
                     strValue = "'" & strValue & "'"
                     Return "CreateDate"
-                ElseIf strTmpoperator = ("recfirstname").ToLower Then
+                ElseIf strTmpFieldName = ("recfirstname").ToLower Then
                     strValue = "'" & strValue & "'"
                     Return "firstname"
-                ElseIf strTmpoperator = ("recpackageId").ToLower Then
+                ElseIf strTmpFieldName = ("recpackageId").ToLower Then
                     Return "packageId"
                 Else
                     Return ""

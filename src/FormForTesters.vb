@@ -514,12 +514,12 @@ Public Class FormForTesters
             If Not elList.Count = 0 Then
                 source = elList(0).ChildNodes(0).Value
 
-                Dim pdfByteStream As Byte()
-                pdfByteStream = Convert.FromBase64String(source)
+                Dim pdfBytes As Byte()
+                pdfBytes = Convert.FromBase64String(source)
 
                 ' The file name is the id text plus .pdf, a relative path, so the file lands in
                 ' the current working directory.
-                CreateImageFile(pdfByteStream, txtApplicantClientIds.Text + ".pdf")
+                CreateImageFile(pdfBytes, txtApplicantClientIds.Text + ".pdf")
             End If
 
         Catch ex As Exception
@@ -599,7 +599,7 @@ Public Class FormForTesters
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim sResults As IO.Stream = Nothing
-        Dim ms As IO.FileStream = Nothing
+        Dim fs As IO.FileStream = Nothing
         Try
             SetWebServiceURL()
 
@@ -632,7 +632,7 @@ Public Class FormForTesters
             End If
             ' The old file was deleted just above, so Append mode starts a new empty file and the
             ' loop writes from its start.
-            ms = New IO.FileStream(fileName, IO.FileMode.Append, IO.FileAccess.Write, IO.FileShare.ReadWrite)
+            fs = New IO.FileStream(fileName, IO.FileMode.Append, IO.FileAccess.Write, IO.FileShare.ReadWrite)
 
 
             ' Reads at most 4096 bytes at a time; the buffer, declared with upper bound 4096,
@@ -640,12 +640,12 @@ Public Class FormForTesters
             ' asked, so only that count is written. The loop ends when Read returns 0 at end of
             ' stream.
             read = sResults.Read(buffer, 0, 4096)
-            ms.Flush()
+            fs.Flush()
             While read > 0
-                ms.Write(buffer, 0, read)
+                fs.Write(buffer, 0, read)
                 read = sResults.Read(buffer, 0, 4096)
             End While
-            ms.Close()
+            fs.Close()
             sResults.Close()
             txtImageJobOutPutMessage.Text = " File Created: " + fileName
 
@@ -668,7 +668,7 @@ Public Class FormForTesters
             End If
 
         Finally
-            If ms IsNot Nothing Then ms.Close()
+            If fs IsNot Nothing Then fs.Close()
             If sResults IsNot Nothing Then sResults.Close()
         End Try
     End Sub
