@@ -19,7 +19,7 @@ Public Class Form2
         Dim strOutPut As String
 
         If Not ValidatePackageID() Then Exit Sub
-        strOutPut = objWS.GetRecProfileRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
+        strOutPut = objWS.GetRecProfileRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text), GetSearchCondition(), txtAttributes.Text)
         txtOutput.Text = strOutPut
     End Sub
     Private Function Build_Sql(ByVal strSearchDetailsXML As String, ByVal AY_ServiceName As AY_ServiceName, ByVal AY_SQLType As AY_SQLType) As String
@@ -181,7 +181,7 @@ Public Class Form2
         Dim strOutPut As String
 
         If Not ValidatePackageID() Then Exit Sub
-        strOutPut = objWS.GetAppSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
+        strOutPut = objWS.GetAppSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text), GetSearchCondition(), txtAttributes.Text)
         txtOutput.Text = strOutPut
     End Sub
     Private Function IsNumeric(ByVal strNumber As String) As Boolean
@@ -215,7 +215,7 @@ Public Class Form2
         Dim strOutPut As String
 
         If Not ValidatePackageID() Then Exit Sub
-        strOutPut = objWS.GetRecSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text.ToString), GetSearchCondition(), txtAttributes.Text.ToString)
+        strOutPut = objWS.GetRecSubmittedRecords("SERVICE_USER", "SERVICE_PASSWORD", Convert.ToInt32(txtPackageID.Text), GetSearchCondition(), txtAttributes.Text)
         txtOutput.Text = strOutPut
     End Sub
 
@@ -271,7 +271,6 @@ Public Class Form2
     Private Function IsAttributePresent(ByRef xmlDoc As XmlDocument, ByRef elementId As String, ByRef attributeNameToSearch As String) As Boolean
         Dim nd As XmlNode
         Dim att As XmlAttribute
-        Dim sb1 As New StringBuilder("")
 
         Dim flag As Boolean = False
         Try
@@ -332,10 +331,10 @@ Public Class Form2
         Dim strTmp As String = ""
         ' The first enabled box wins. If neither is enabled, the condition is "".
         If txtSearchDetails.Enabled Then
-            strTmp = txtSearchDetails.Text.ToString
+            strTmp = txtSearchDetails.Text
 
         ElseIf txtSearchDetails2.Enabled Then
-            strTmp = txtSearchDetails2.Text.ToString
+            strTmp = txtSearchDetails2.Text
 
         End If
 

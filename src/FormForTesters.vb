@@ -33,8 +33,8 @@ Public Class FormForTesters
         sResults = objWS.GetRecProfileRecords(txtUserID.Text, _
                                               txtPassword.Text, _
                                               Convert.ToInt32(txtPackageID.Text), _
-                                              txtSearchDetails.Text.ToString(), _
-                                              txtAttributes.Text.ToString())
+                                              txtSearchDetails.Text, _
+                                              txtAttributes.Text)
         txtOutput.Text = FormatXML(sResults)
     End Sub
 
@@ -55,8 +55,8 @@ Public Class FormForTesters
         sResults = objWS.GetAppSubmittedRecords(txtUserID.Text, _
                                                 txtPassword.Text, _
                                                 Convert.ToInt32(txtPackageID.Text), _
-                                                txtSearchDetails.Text.ToString(), _
-                                                txtAttributes.Text.ToString())
+                                                txtSearchDetails.Text, _
+                                                txtAttributes.Text)
         txtOutput.Text = FormatXML(sResults)
     End Sub
 
@@ -75,8 +75,8 @@ Public Class FormForTesters
         sResults = objWS.GetRecSubmittedRecords(txtUserID.Text, _
                                                 txtPassword.Text, _
                                                 Convert.ToInt32(txtPackageID.Text), _
-                                                txtSearchDetails.Text.ToString(), _
-                                                txtAttributes.Text.ToString())
+                                                txtSearchDetails.Text, _
+                                                txtAttributes.Text)
         txtOutput.Text = FormatXML(sResults)
     End Sub
 
@@ -211,8 +211,8 @@ Public Class FormForTesters
         sResults = objWS.GetAppSubmittedRecords(txtUserID.Text, _
                                                 txtPassword.Text, _
                                                 Convert.ToInt32(txtPackageID.Text), _
-                                                txtSearchDetails.Text.ToString(), _
-                                                txtAttributes.Text.ToString())
+                                                txtSearchDetails.Text, _
+                                                txtAttributes.Text)
         txtOutput.Text = FormatXML(sResults)
 
     End Sub
@@ -236,8 +236,8 @@ Public Class FormForTesters
         sResults = objWS.GetRecSubmittedRecords(txtUserID.Text, _
                                                 txtPassword.Text, _
                                                 Convert.ToInt32(txtPackageID.Text), _
-                                                txtSearchDetails.Text.ToString(), _
-                                                txtAttributes.Text.ToString())
+                                                txtSearchDetails.Text, _
+                                                txtAttributes.Text)
         txtOutput.Text = FormatXML(sResults)
     End Sub
 
@@ -659,7 +659,6 @@ Public Class FormForTesters
                 doc.LoadXml(ex.Message)
             Catch
             End Try
-            Dim source As String = ""
             Dim elList As Xml.XmlNodeList = doc.GetElementsByTagName("error")
             If Not elList.Count = 0 Then
                 txtImageJobOutPutMessage.Text = elList(0).Attributes("message").Value
