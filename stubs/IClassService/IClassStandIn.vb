@@ -71,8 +71,7 @@ Public Class IClassStandIn
         If submittedField IsNot Nothing Then found = found.Where(Function(r) FieldValue(r, submittedField) <> "")
         If Not String.IsNullOrWhiteSpace(searchXML) Then
             For Each condition In XElement.Parse(searchXML).Elements("field")
-                Dim c = condition
-                found = found.Where(Function(r) Holds(FieldValue(r, c.@id), CStr(c.Attribute("operator")), c.@value))
+                found = found.Where(Function(r) Holds(FieldValue(r, condition.@id), CStr(condition.Attribute("operator")), condition.@value))
             Next
         End If
         Dim asked = XElement.Parse(attributesXML).Elements("attr").ToList()
